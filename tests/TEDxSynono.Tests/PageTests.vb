@@ -1,0 +1,24 @@
+Public Class PageTests
+    Implements IClassFixture(Of SiteFixture)
+
+    Private ReadOnly site As SiteFixture
+
+    Public Sub New(site As SiteFixture)
+        Me.site = site
+    End Sub
+
+    <Fact>
+    Public Sub StartPageAndPlainPagesAnswerWithTheirMarkup()
+        Dim start = site.Page("")
+        Assert.Equal(start, site.Page("WebForm1.aspx"))
+        For Each target In {"WebForm3", "WebForm4", "WebForm5", "WebForm6", "WebForm7", "WebForm9"}
+            Assert.Contains("<a href=""" & target & ".aspx"">", start)
+        Next
+        For Each n In {5, 6, 7}
+            Dim page = site.Page("WebForm" & n & ".aspx")
+            Assert.Contains("<h1>WebForm" & n & "</h1>", page)
+            Assert.Contains("<a href=""WebForm1.aspx"">", page)
+        Next
+    End Sub
+End Class
+
