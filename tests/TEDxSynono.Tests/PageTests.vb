@@ -1,3 +1,5 @@
+Imports System.Text.RegularExpressions
+
 Public Class PageTests
     Implements IClassFixture(Of SiteFixture)
 
@@ -20,5 +22,14 @@ Public Class PageTests
             Assert.Contains("<a href=""WebForm1.aspx"">", page)
         Next
     End Sub
-End Class
 
+    <Fact>
+    Public Sub TeamProfileShowsTheRowChosenByE()
+        Dim page = site.Page("WebForm3.aspx?e=2")
+        Assert.Contains("INÊS CORREIA BRANCO", page)
+        Assert.Contains("[Co-organizer / Design]", page)
+        Assert.Contains("<span class=""texto_e_en"">She was born in 1st January, 1970", page)
+        Assert.Single(Regex.Matches(page, "She believes in the good examples of our society"))
+        Assert.Contains("Rui Tavares Lopes", site.Page("WebForm3.aspx"))
+    End Sub
+End Class
