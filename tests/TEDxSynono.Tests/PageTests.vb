@@ -32,4 +32,15 @@ Public Class PageTests
         Assert.Single(Regex.Matches(page, "She believes in the good examples of our society"))
         Assert.Contains("Rui Tavares Lopes", site.Page("WebForm3.aspx"))
     End Sub
+
+    <Fact>
+    Public Sub SpeakerProfileShowsTheRowChosenByO()
+        Dim page = site.Page("WebForm4.aspx?o=7")
+        Assert.Contains("Henrique Silva", page)
+        Assert.Contains("©Paulo Soares", page)
+        Assert.Contains("<iframe width=""420"" height=""315"" src=""//www.youtube.com/embed/9kCnzwnASDw?rel=0""", page)
+        Dim first = site.Page("WebForm4.aspx")
+        Assert.Contains("Álvaro Costa <span class=""funcao_e"">[Host]</span>", first)
+        Assert.Contains("youtube.com/embed/gYGqgznHNAo", first)
+    End Sub
 End Class
