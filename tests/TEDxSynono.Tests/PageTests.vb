@@ -43,4 +43,11 @@ Public Class PageTests
         Assert.Contains("Álvaro Costa <span class=""funcao_e"">[Host]</span>", first)
         Assert.Contains("youtube.com/embed/gYGqgznHNAo", first)
     End Sub
+
+    <Fact>
+    Public Sub MediaPageShowsTheSectionChosenByM()
+        Assert.Contains("<h1>Media 2</h1>", site.Page("WebForm9.aspx?m=2"))
+        Assert.Contains("<h1>Media 1</h1>", site.Page("WebForm9.aspx?m=9"))
+        Assert.Contains("<h1>Media 1</h1>", site.Page("WebForm9.aspx"))
+    End Sub
 End Class
