@@ -6,8 +6,8 @@ Public Class WebForm3
     Inherits System.Web.UI.Page
 
     ''' <summary>
-    ''' Team number read from e. Only 0 is replaced by 1, so any other value reaches the page as it
-    ''' came in, including negatives, values above 20, and numbers with no filled row.
+    ''' Team number read from e. Text that is not a whole number and values outside 1 to 20 are
+    ''' replaced by 1, so only numbers with no filled row reach the page as empty columns.
     ''' </summary>
     Public equipa As Integer
     ''' <summary>
@@ -25,13 +25,12 @@ Public Class WebForm3
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' Request searches the query string, form, cookies and server variables, so a form field
-        ' or cookie named e can also set the team. A missing value is Nothing, which CInt turns
-        ' into 0. Text that is not a number, including an empty string, throws an
-        ' InvalidCastException.
-        equipa = CInt(Request("e"))
-        ' A missing e and e=0 both open the first profile; no upper or lower limit is applied
-        ' here.
-        If equipa = 0 Then
+        ' or cookie named e can also set the team. TryParse leaves 0 for a missing value and for
+        ' text that is not a whole number, including an empty string or one too large for an
+        ' Integer.
+        Integer.TryParse(Request("e"), equipa)
+        ' A missing e, e=0 and any number outside the rows of CV all open the first profile.
+        If equipa < 1 Or equipa > UBound(CV) Then
             equipa = 1
         End If
 

@@ -5,9 +5,8 @@
 Public Class WebForm4
     Inherits System.Web.UI.Page
     ''' <summary>
-    ''' Speaker number taken from the request, or 1 when none is given. It is not range-checked: any
-    ''' integer other than 0 is kept as sent, so -3 or 99 survive Page_Load unchanged even though CV
-    ''' rows only run from 0 to 30.
+    ''' Speaker number taken from the request, or 1 when none is given. Numbers outside 1 to 30,
+    ''' the rows of CV, and text that is not a whole number also become 1.
     ''' </summary>
     Public orador As Integer
     ''' <summary>
@@ -25,14 +24,12 @@ Public Class WebForm4
     ''' </summary>
     Protected Sub Page_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Request(key) looks in the query string, then form fields, cookies and server variables.
-        ' It returns Nothing when "o" is absent from all of them. Assigning that String to an
-        ' Integer relies on implicit conversion: Nothing becomes 0 and "7" becomes 7. A decimal
-        ' such as "3.5" is rounded to even, giving 4. Text that is not a number throws
-        ' InvalidCastException before any of CV is filled.
-        orador = Request("o")
-        ' This check covers both a missing parameter and an explicit o=0, and it is what makes
-        ' speaker 1 the default.
-        If orador = 0 Then
+        ' It returns Nothing when "o" is absent from all of them. TryParse turns "7" into 7 and
+        ' leaves 0 for Nothing and for text that is not a whole number, such as "3.5" or "abc".
+        Integer.TryParse(Request("o"), orador)
+        ' This check covers a missing parameter, an explicit o=0 and numbers with no row in CV,
+        ' and it is what makes speaker 1 the default.
+        If orador < 1 Or orador > UBound(CV) Then
             orador = 1
         End If
 
