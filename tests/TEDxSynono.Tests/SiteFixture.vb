@@ -36,7 +36,7 @@ Public Class SiteFixture
 
     Public Function Page(path As String) As String
         Dim response = Client.GetAsync(path).Result
-        Assert.Equal(200, CInt(response.StatusCode))
+        Assert.Equal(Net.HttpStatusCode.OK, response.StatusCode)
         Return response.Content.ReadAsStringAsync().Result
     End Function
 
